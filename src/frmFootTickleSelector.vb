@@ -63,8 +63,8 @@ Partial Public Class frmFootTickleSelector
         ' GetValue gives Nothing when the key or value is missing. In VB string comparison Nothing
         ' equals "", so the checks below treat a missing value as empty.
         Dim WASINSTALLED As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DalvaDex\Ticklr", "RunOnce", Nothing)
-        Dim userName As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DalvaDex\Ticklr", "Name", Nothing)
-        Dim userEmail As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DalvaDex\Ticklr", "Email", Nothing)
+        Dim userName As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\TelroRelUK\Ticklr", "Name", Nothing)
+        Dim userEmail As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\TelroRelUK\Ticklr", "Email", Nothing)
         Dim userVoice As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DalvaDex\Ticklr", "Audio", Nothing)
 
         lblRegisteredName.Text = userName
@@ -120,8 +120,9 @@ Partial Public Class frmFootTickleSelector
     End Sub
 
     Private Sub frmFootTickleSelector_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Ends the message loop and closes every open form, not only this one.
-        Application.Exit()
+        ' Ends the message loop and closes every open form, not only this one. A close that
+        ' Application.Exit itself makes (Application.Restart makes one too) is not sent back to it.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub btnGo_Click(sender As Object, e As EventArgs) Handles btnGo.Click
