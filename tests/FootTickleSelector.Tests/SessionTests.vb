@@ -71,12 +71,15 @@ Public Class SessionTests
                    Dim main = OpenMain()
                    main.lblMinutesMax.Text = "1"
                    main.btnMethodSession.PerformClick()
+                   main.chkSafeWord.Checked = True
+                   main.lblSafeword.Text = "Pear"
                    main.chkTorture0.Checked = True
                    main.chkTorture1.Checked = True
                    main.btnStartSession.PerformClick()
                    Dim counted As New List(Of String)
                    ui.OnWindow("frmSelectedTortureWindow", Sub(window)
                                                               Dim selected = CType(window, frmSelectedTortureWindow)
+                                                              Assert.Equal("1 minute or say ""Pear""", selected.lblTime.Text)
                                                               AddHandler selected.lblCountdown.TextChanged, Sub() counted.Add(selected.lblCountdown.Text)
                                                               selected.tmrCountdown.Interval = 5
                                                           End Sub)
@@ -131,6 +134,8 @@ Public Class SessionTests
                    Dim spoken = Ui.Spoken(main, Sub() restarted = Ui.Restarts(Sub() main.btnGo.PerformClick()))
                    Assert.True(restarted)
                    Assert.Contains(voice & ": Session timer started. 2minutes.", spoken)
+                   Assert.Contains(voice & ": Alpha", spoken)
+                   Assert.Contains(voice & ": " & main.lblNumber.Text, spoken)
                    Assert.Equal({"01:59", "01:58"}, counted.Take(2))
                    Assert.Equal({"01:00", "00:59"}, counted.SkipWhile(Function(c) c <> "01:00").Take(2))
                    Assert.Contains(voice & ": One minute remaining on the session timer", spoken)
@@ -178,6 +183,7 @@ Public Class SessionTests
 
     <Fact>
     Public Sub RemainingTimeIsSpokenInWords()
+        SaveMethods("Alpha")
         Ui.Run(Sub(ui)
                    Dim main = OpenMain()
                    Dim sec = GetType(frmFootTickleSelector).GetField("sec", BindingFlags.NonPublic Or BindingFlags.Instance)
