@@ -76,7 +76,7 @@ Public Class frmNumberPadMinMin
 
                 ' Yes copies the maximum into the minimum and closes; No clears the entry so the
                 ' user starts again.
-                If MsgBox(msg, vbYesNo + vbCritical + vbQuestion, "Invalid number for minimum minutes") = vbYes Then
+                If MsgBox(msg, vbYesNo + vbQuestion, "Invalid number for minimum minutes") = vbYes Then
                     frmFootTickleSelector.lblMinutesMin.Text = frmFootTickleSelector.lblMinutesMax.Text
                     Me.Close()
                 Else

@@ -263,7 +263,7 @@ Partial Public Class frmFootTickleSelector
         Dim response As MsgBoxResult = MsgBox(
             "This will reset tickle types to the default options and reset the session." +
             vbNewLine + vbNewLine + "Are you use you want to do this?",
-            MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question,
+            MsgBoxStyle.YesNo + MsgBoxStyle.Question,
             vbNullString)
         ' Any answer other than Yes leaves the registry and the session untouched.
         If response = MsgBoxResult.Yes Then

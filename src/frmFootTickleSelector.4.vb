@@ -220,8 +220,9 @@ Partial Public Class frmFootTickleSelector
     'Background workers are slow - let the user know when they have completed and that they can use them once more
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         'Let the preview button (as a test example) know that the routine has completed and give control of the preview button back to the user on the UI
-        'Note - the button will remain locked if coding errors occur in the worker routine itself
+        'Note - this also runs when the worker routine itself fails, so the error is shown to the user
         backgroundWorkerAvailable = True
+        If e.Error IsNot Nothing Then MsgBox("The voice feedback could not be spoken: " & e.Error.Message, MsgBoxStyle.Critical, "Voice feedback")
         ' SVSFDefault speech is synchronous, so this runs only after the whole quip has been
         ' spoken. The preview button stays disabled until then.
         btnAudioPreview.Enabled = True

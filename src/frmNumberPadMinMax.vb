@@ -80,7 +80,7 @@ Public Class frmNumberPadMinMax
                 'check if user wants to set max to min
                 Select Case MsgBox("The maximum minutes cannot be set to " & txtNumber.Text & " because the minimum minutes is set to " & frmFootTickleSelector.lblMinutesMin.Text & "." _
                 & vbNewLine & vbNewLine & "Set the maximum minutes to " & frmFootTickleSelector.lblMinutesMin.Text & "?",
-                vbYesNo + vbCritical + vbQuestion, "Invalid number for maximum minutes")
+                vbYesNo + vbQuestion, "Invalid number for maximum minutes")
                     Case vbYes
                         frmFootTickleSelector.lblMinutesMax.Text = frmFootTickleSelector.lblMinutesMin.Text
                         Me.Close()

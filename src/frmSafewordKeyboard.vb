@@ -17,17 +17,13 @@ Public Class frmSafewordKeyboard
     End Sub
 
     ''' <summary>
-    ''' Deletes only the last character, wherever the caret is. Trim also strips leading and
-    ''' trailing spaces first, e.g. "Abc " becomes "Abc" and then "Ab", so one press can remove more
-    ''' than one character.
+    ''' Deletes only the last character, wherever the caret is, spaces included: "Abc " becomes "Abc".
     ''' </summary>
     Private Sub btnBackspace_Click(sender As Object, e As EventArgs) Handles btnBackspace.Click
         'Check the safeword texbox has enough characters to perform a backspace, else (safe) do nothing
         If txtSafeword.Text.Length <> 0 Then
-            'Acticate the back space. First trimming to end (in case they dropped the cursor somewhere else), and then delete the last charachter
-            Dim trimmedText As String = txtSafeword.Text.Trim()
-            ' A box holding only spaces trims to empty, and Remove(-1) would throw, so that case
-            ' just clears the box.
+            'Acticate the back space: delete the last charachter (even if they dropped the cursor somewhere else)
+            Dim trimmedText As String = txtSafeword.Text
             If trimmedText.Length <> 0 Then
                 txtSafeword.Text = trimmedText.Remove(trimmedText.Length - 1)
             Else

@@ -38,9 +38,9 @@ Public Class frmSessionTimeLimit
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        If txtNumber.TextLength > 0 Then
-            ' The text holds one to three digits with no leading zero, so min and originalMinutes
-            ' get a value from 1 to 999.
+        If Val(txtNumber.Text) > 0 Then
+            ' The text holds one to three digits that are not all zeros (deleting the first digit
+            ' can leave "0"), so min and originalMinutes get a value from 1 to 999.
             frmFootTickleSelector.min = txtNumber.Text
             frmFootTickleSelector.originalMinutes = txtNumber.Text
             Dim minString As String
@@ -75,7 +75,8 @@ Public Class frmSessionTimeLimit
 
     Private Sub txtNumber_KeyDown(sender As Object, e As KeyEventArgs) Handles txtNumber.KeyDown
         If e.KeyCode = Keys.Enter Then
-            userEnterPressed = True
+            ' btnSave_Click sets userEnterPressed only when it saves: the button is disabled while
+            ' the box is empty, and closing then still restarts.
             btnSave.PerformClick()
         End If
     End Sub
