@@ -198,19 +198,19 @@ Partial Public Class frmFootTickleSelector
     End Sub
 
     ''' <summary>
-    ''' Lets through only backspace (8) and the digits 0 to 9 (48 to 57). While the field is empty
-    ''' the lower bound is 49, so the first digit cannot be 0. Typing 0 into an empty field is
+    ''' Lets through only backspace and the digits 0 to 9. While the field is empty the lower
+    ''' bound is 1, so the first digit cannot be 0. Typing 0 into an empty field is
     ''' blocked, but 1 then 0 gives "10".
     ''' </summary>
     Private Sub lblMinutesMin_KeyPress(sender As Object, e As KeyPressEventArgs) Handles lblMinutesMin.KeyPress
         If lblMinutesMin.Text.Length > 0 Then
-            If (Asc(e.KeyChar) <> 8 AndAlso (Asc(e.KeyChar) < 48 _
-                   Or Asc(e.KeyChar) > 57)) Then
+            If (Asc(e.KeyChar) <> Keys.Back AndAlso (Asc(e.KeyChar) < Keys.D0 _
+                   Or Asc(e.KeyChar) > Keys.D9)) Then
                 e.Handled = True
             End If
         Else
-            If (Asc(e.KeyChar) <> 8 AndAlso (Asc(e.KeyChar) < 49 _
-                   Or Asc(e.KeyChar) > 57)) Then
+            If (Asc(e.KeyChar) <> Keys.Back AndAlso (Asc(e.KeyChar) < Keys.D1 _
+                   Or Asc(e.KeyChar) > Keys.D9)) Then
                 e.Handled = True
             End If
         End If
@@ -221,13 +221,13 @@ Partial Public Class frmFootTickleSelector
     ''' </summary>
     Private Sub lblMinutesMax_KeyPress(sender As Object, e As KeyPressEventArgs) Handles lblMinutesMax.KeyPress
         If lblMinutesMax.Text.Length > 0 Then
-            If (Asc(e.KeyChar) <> 8 AndAlso (Asc(e.KeyChar) < 48 _
-                   Or Asc(e.KeyChar) > 57)) Then
+            If (Asc(e.KeyChar) <> Keys.Back AndAlso (Asc(e.KeyChar) < Keys.D0 _
+                   Or Asc(e.KeyChar) > Keys.D9)) Then
                 e.Handled = True
             End If
         Else
-            If (Asc(e.KeyChar) <> 8 AndAlso (Asc(e.KeyChar) < 49 _
-                   Or Asc(e.KeyChar) > 57)) Then
+            If (Asc(e.KeyChar) <> Keys.Back AndAlso (Asc(e.KeyChar) < Keys.D1 _
+                   Or Asc(e.KeyChar) > Keys.D9)) Then
                 e.Handled = True
             End If
         End If

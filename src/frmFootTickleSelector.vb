@@ -53,7 +53,7 @@ Partial Public Class frmFootTickleSelector
         ' long. Clicks and timer ticks are handled during the wait, so handlers can run again
         ' before it returns.
         For i As Integer = 0 To miliseconds
-            System.Threading.Thread.Sleep(0001)
+            System.Threading.Thread.Sleep(1)
             Application.DoEvents()
         Next
     End Sub

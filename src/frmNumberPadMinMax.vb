@@ -123,11 +123,11 @@ Public Class frmNumberPadMinMax
         If e.KeyCode = Keys.Enter Then btnSave.PerformClick()
     End Sub
 
-    Private Sub txtNumber_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNumber.KeyPress, txtNumber.KeyPress
+    Private Sub txtNumber_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNumber.KeyPress
         'ensures only numbers allowed
         If txtNumber.TextLength = 0 Then
             ' Prevent typing 0 first
-            If Not Asc(e.KeyChar) = 8 Then
+            If Not Asc(e.KeyChar) = Keys.Back Then
                 ' Keys.D0 is 48, the character code of "0", so this blocks only a leading zero.
                 ' Backspace (8) is let through by the check above.
                 If Asc(e.KeyChar) = Keys.D0 Then
@@ -137,7 +137,7 @@ Public Class frmNumberPadMinMax
             End If
         End If
         'This is the typical process of allowing only Numbers
-        If Not Asc(e.KeyChar) = 8 Then
+        If Not Asc(e.KeyChar) = Keys.Back Then
             ' Digits are codes 48 to 57. Any other key except backspace is dropped before it
             ' reaches the box.
             If Asc(e.KeyChar) < Keys.D0 Or Asc(e.KeyChar) > Keys.D9 Then

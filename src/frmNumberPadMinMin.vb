@@ -106,21 +106,20 @@ Public Class frmNumberPadMinMin
             btnSave.PerformClick()
         End If
     End Sub
-    Private Sub txtNumber_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNumber.KeyPress, txtNumber.KeyPress
+    Private Sub txtNumber_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNumber.KeyPress
         'Stops the user from enterin invalid characters
         If txtNumber.TextLength = 0 Then
-            ' 8 is Backspace and 48 is "0": a zero typed into an empty box is refused, while
-            ' Backspace always passes.
-            If Asc(e.KeyChar) <> 8 Then
-                If Asc(e.KeyChar) = 48 Then
+            ' A zero typed into an empty box is refused, while Backspace always passes.
+            If Asc(e.KeyChar) <> Keys.Back Then
+                If Asc(e.KeyChar) = Keys.D0 Then
                     e.Handled = True
                 End If
             End If
         End If
 
-        If Asc(e.KeyChar) <> 8 Then
-            ' Only 48 to 57, the digits "0" to "9", are accepted from the keyboard.
-            If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
+        If Asc(e.KeyChar) <> Keys.Back Then
+            ' Only the digits "0" to "9" are accepted from the keyboard.
+            If Asc(e.KeyChar) < Keys.D0 Or Asc(e.KeyChar) > Keys.D9 Then
                 e.Handled = True
             End If
         End If

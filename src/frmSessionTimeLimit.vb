@@ -86,12 +86,12 @@ Public Class frmSessionTimeLimit
         If txtNumber.TextLength = 0 Then
             ' Character 8 is Backspace and 48 to 57 are the digits 0 to 9. Enter is also rejected
             ' here, so it is handled in KeyDown.
-            If Not Asc(e.KeyChar) = 8 Then
-                If Asc(e.KeyChar) = 48 Then e.Handled = True   'typed 0 when nothing else in the box 
+            If Not Asc(e.KeyChar) = Keys.Back Then
+                If Asc(e.KeyChar) = Keys.D0 Then e.Handled = True   'typed 0 when nothing else in the box 
             End If
         End If
-        If Not Asc(e.KeyChar) = 8 Then
-            If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then 'the value entered must be in the range 0 to 9
+        If Not Asc(e.KeyChar) = Keys.Back Then
+            If Asc(e.KeyChar) < Keys.D0 Or Asc(e.KeyChar) > Keys.D9 Then 'the value entered must be in the range 0 to 9
                 e.Handled = True
             End If
         End If
