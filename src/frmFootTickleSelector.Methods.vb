@@ -80,7 +80,7 @@ Partial Public Class frmFootTickleSelector
     Private Sub selectTorture()
         Dim randomNumber As Integer
         ' The loop runs getRandomSelectorNumber() + 1 times because VB's For includes both ends.
-        For number As Object = 0 To getRandomSelectorNumber()
+        For number As Integer = 0 To getRandomSelectorNumber()
             ' The index is used straight away on listOfTortures, so it must be below Count or the
             ' lookup throws.
             randomNumber = getRandom(0, listOfTortures.Count)
@@ -239,7 +239,7 @@ Partial Public Class frmFootTickleSelector
     ''' </summary>
     Private Sub chooseMinutes()
         Dim randomNumber As Integer
-        For Item As Object = 0 To getRandomSelectorNumber()
+        For Item As Integer = 0 To getRandomSelectorNumber()
             ' Both labels must hold whole numbers here; Convert.ToInt32 throws on empty or
             ' non-numeric text. The upper argument is one past the maximum, so with min 2 and max
             ' 5 the call is getRandom(2, 6).

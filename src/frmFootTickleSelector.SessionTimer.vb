@@ -1,14 +1,6 @@
 Partial Public Class frmFootTickleSelector
     Inherits System.Windows.Forms.Form
 
-    'Declaring variables for the session timer depending on time selected
-
-    'Declaring variables for program function
-
-    'Variables for background workers and timer used in audio preview and general program operation
-
-    'Required by the Windows Form Designer
-
     'Countdown timer which waits for elapsed time and then ends program when set-up timer has finished
     Private Sub countdownTimer_Tick(sender As Object, e As EventArgs) Handles countdownTimer.Tick
         'If sec and min = 0 end program
@@ -197,17 +189,15 @@ Partial Public Class frmFootTickleSelector
         'Voices and quips are strings, so everything is cast as string, although the first argument is actually an integer for the voice
         Dim args() As String = e.Argument
         'Define voices
-        Dim selectedVoice = CStr(Integer.Parse(args(0)))
+        Dim selectedVoice = Integer.Parse(args(0))
         'Define quips
-        Dim selectedQuip = CStr(args(1))
+        Dim selectedQuip = args(1)
 
         'Assign voice-to-speak context according to selection
         'Establish voice selection parameters
-        Dim objVoiceSelect As New SpeechLib.SpVoice
         ' A new voice object is created on the worker thread for every request, so no voice
         ' instance is shared with the UI thread.
-        Dim speechVoice As SpeechLib.ISpeechVoice
-        speechVoice = objVoiceSelect
+        Dim speechVoice As New SpeechLib.SpVoice
         ' The voice is chosen by its position in the installed voice list. Integer.Parse above
         ' throws if the first argument is not a whole number, and the worker then ends before
         ' speaking.

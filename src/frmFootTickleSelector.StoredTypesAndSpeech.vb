@@ -453,16 +453,15 @@ Partial Public Class frmFootTickleSelector
         ' The voice is passed as its combo index in text form, not as a description. The worker
         ' has to look it up in GetVoices again.
         If cboVoices.SelectedItem <> "None" Then
-            Dim threadVoice As String = cboVoices.SelectedIndex.ToString
-            ' n(1) declares two elements, 0 and 1: the voice index and the text.
-            Dim n(1) As String
-            n(0) = threadVoice
-            n(1) = stringToSpeak
+            ' workerArguments(1) declares two elements, 0 and 1: the voice index and the text.
+            Dim workerArguments(1) As String
+            workerArguments(0) = cboVoices.SelectedIndex.ToString
+            workerArguments(1) = stringToSpeak
             ' The flag keeps RunWorkerAsync from being called while the worker is busy. A request
             ' made while the flag is False is dropped, not queued.
             If backgroundWorkerAvailable = True Then
                 backgroundWorkerAvailable = False
-                BackgroundWorker1.RunWorkerAsync(n)
+                BackgroundWorker1.RunWorkerAsync(workerArguments)
             End If
         End If
     End Sub
@@ -480,20 +479,20 @@ Partial Public Class frmFootTickleSelector
         voices = speaker.GetVoices("", "")
         Dim voice As SpeechLib.ISpeechObjectToken
         'get array list set
-        Dim n As New ArrayList
+        Dim voiceDescriptions As New ArrayList
         'Loop over each speech object in the collection
         For i = 0 To voices.Count - 1
             'Set var to represent each computer voice - voices.item(i)
             voice = voices.Item(i)
             'load computer voices into combo box - get their description
-            n.Add(voice.GetDescription)
+            voiceDescriptions.Add(voice.GetDescription)
         Next i
         ' "None" is added after every installed voice so that indexes 0 to Count-1 still match
         ' GetVoices. With no voices installed, "None" is the only entry.
-        n.Add("None")
+        voiceDescriptions.Add("None")
         ' Assigning DataSource selects the first item and raises SelectedIndexChanged. That
         ' handler then saves the selection under "Audio".
-        cboVoices.DataSource = n
+        cboVoices.DataSource = voiceDescriptions
     End Sub
 
     Private Sub cboVoices_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cboVoices.SelectedIndexChanged

@@ -23,12 +23,7 @@ Public Class frmSafewordKeyboard
         'Check the safeword texbox has enough characters to perform a backspace, else (safe) do nothing
         If txtSafeword.Text.Length <> 0 Then
             'Acticate the back space: delete the last charachter (even if they dropped the cursor somewhere else)
-            Dim trimmedText As String = txtSafeword.Text
-            If trimmedText.Length <> 0 Then
-                txtSafeword.Text = trimmedText.Remove(trimmedText.Length - 1)
-            Else
-                txtSafeword.Text = ""
-            End If
+            txtSafeword.Text = txtSafeword.Text.Remove(txtSafeword.Text.Length - 1)
             'Return focus to end of text
             moveCursorToEndOfLine()
         End If

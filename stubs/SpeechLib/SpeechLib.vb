@@ -20,12 +20,6 @@ Namespace SpeechLib
         Function Item(Index As Integer) As ISpeechObjectToken
     End Interface
 
-    Public Interface ISpeechVoice
-        Property Voice As ISpeechObjectToken
-        Function GetVoices(Optional RequiredAttributes As String = "", Optional OptionalAttributes As String = "") As ISpeechObjectTokens
-        Function Speak(Text As String, Optional Flags As SpeechVoiceSpeakFlags = SpeechVoiceSpeakFlags.SVSFDefault) As Integer
-    End Interface
-
     ' One espeak-ng voice: its VoiceName describes it, its File column chooses it for espeak-ng -v.
     Friend Class SpObjectToken
         Implements ISpeechObjectToken
@@ -69,11 +63,10 @@ Namespace SpeechLib
     End Class
 
     Public Class SpVoice
-        Implements ISpeechVoice
 
-        Public Property Voice As ISpeechObjectToken Implements ISpeechVoice.Voice
+        Public Property Voice As ISpeechObjectToken
 
-        Public Function GetVoices(Optional RequiredAttributes As String = "", Optional OptionalAttributes As String = "") As ISpeechObjectTokens Implements ISpeechVoice.GetVoices
+        Public Function GetVoices(Optional RequiredAttributes As String = "", Optional OptionalAttributes As String = "") As ISpeechObjectTokens
             Try
                 Return New SpObjectTokens(RunEspeak("--voices=en"))
             Catch ex As ComponentModel.Win32Exception
@@ -82,7 +75,7 @@ Namespace SpeechLib
             End Try
         End Function
 
-        Public Function Speak(Text As String, Optional Flags As SpeechVoiceSpeakFlags = SpeechVoiceSpeakFlags.SVSFDefault) As Integer Implements ISpeechVoice.Speak
+        Public Function Speak(Text As String, Optional Flags As SpeechVoiceSpeakFlags = SpeechVoiceSpeakFlags.SVSFDefault) As Integer
             Dim token = DirectCast(Voice, SpObjectToken)
             Console.WriteLine(token.Name & ": " & Text)
             RunEspeak("-v " & token.File & " """ & Text.Replace("""", "") & """")
